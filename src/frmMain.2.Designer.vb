@@ -1,0 +1,69 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtSymetricPlainText As System.Windows.Forms.TextBox
+    Friend WithEvents txtSymetricCipherText As System.Windows.Forms.TextBox
+    Friend WithEvents cmdDecryptFromClipBoard As System.Windows.Forms.Button
+    Friend WithEvents cmdEncrypt As System.Windows.Forms.Button
+    Friend WithEvents cmdDecrypt As System.Windows.Forms.Button
+    Friend WithEvents cmbPasses As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbOuputType As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbEncryptAlg As System.Windows.Forms.ComboBox
+    Friend WithEvents chkEncrypt2ClipBoard As System.Windows.Forms.CheckBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtECryptInfo As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtIV As System.Windows.Forms.TextBox
+    Friend WithEvents cmdDefaultIV As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtDesIV2_Key As System.Windows.Forms.TextBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents symmetric As System.Windows.Forms.TabPage
+    Friend WithEvents DoT_NET_RSA As System.Windows.Forms.TabPage
+    Friend WithEvents cmdGenRSAKeys As System.Windows.Forms.Button
+    Friend WithEvents txtRSAPrivateKey As System.Windows.Forms.TextBox
+    Friend WithEvents txtRSAPublicKey As System.Windows.Forms.TextBox
+    Friend WithEvents cmbRSAKeySize As System.Windows.Forms.ComboBox
+    Friend WithEvents lblPublicKey As System.Windows.Forms.Label
+    Friend WithEvents txtRSACipherText As System.Windows.Forms.TextBox
+    Friend WithEvents txtRSAPlainText As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents lblPrivKey As System.Windows.Forms.Label
+    Friend WithEvents PGP As System.Windows.Forms.TabPage
+    Friend WithEvents cmdDecryptwPrivateKey As System.Windows.Forms.Button
+    Friend WithEvents cmdDecryptwPublicKey As System.Windows.Forms.Button
+    Friend WithEvents cmdEncryptwPrivateKey As System.Windows.Forms.Button
+    Friend WithEvents cmdEncryptwPublicKey As System.Windows.Forms.Button
+    Friend WithEvents Encoding As System.Windows.Forms.TabPage
+    Friend WithEvents anXoR As System.Windows.Forms.TabPage
+    Friend WithEvents Full_RSA As System.Windows.Forms.TabPage
+    Friend WithEvents cmdLoadExtPublicKey As System.Windows.Forms.Button
+    Friend WithEvents cmdFullRsaDecryptwPrivate As System.Windows.Forms.Button
+    Friend WithEvents cmdFullRsaDecryptwPublic As System.Windows.Forms.Button
+    Friend WithEvents cmdLoadFullRSAKeys As System.Windows.Forms.Button
+    Friend WithEvents cmdSaveFullRSAKeys As System.Windows.Forms.Button
+    Friend WithEvents cmdFullRsaEncryptwPrivate As System.Windows.Forms.Button
+    Friend WithEvents cmdFullRSAEncryptwPublic As System.Windows.Forms.Button
+
+
+    Friend WithEvents lblFullRsaCipherText As System.Windows.Forms.Label
+    Friend WithEvents lblFullRSAPlainText As System.Windows.Forms.Label
+    Friend WithEvents lblFullRsaPrivate As System.Windows.Forms.Label
+    Friend WithEvents lblFullRsaPublic As System.Windows.Forms.Label
+    Friend WithEvents txtFullRSACipher As System.Windows.Forms.TextBox
+    Friend WithEvents txtFullRSAPlainText As System.Windows.Forms.TextBox
+    Friend WithEvents cmdFullRSAGenerate As System.Windows.Forms.Button
+    Friend WithEvents txtFullRSAPrivate As System.Windows.Forms.TextBox
+    Friend WithEvents txtFullRSAPublic As System.Windows.Forms.TextBox
+    Friend WithEvents cmbFullRSAKeySize As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFullRsaCalcTime As System.Windows.Forms.Label
+    Friend WithEvents lblDotNetCalcTime As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents cmbFullRsaTypeOutput As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents cmdClearFullRsaAll As System.Windows.Forms.Button
+End Class
