@@ -49,7 +49,7 @@ Partial Public Class frmMain
 
     '-------------------------------------------------------------------------------
     Private Function Encrypt_Text_TripleDes(ByVal eString As String) As String
-        Dim des As New TripleDes
+        Dim des As New TripleDes(m_sKey, m_bytDES_IV)
 
         Dim sEncrypt As String
         sEncrypt = des.Encrypt(eString)
@@ -57,7 +57,7 @@ Partial Public Class frmMain
     End Function
 
     Private Function Decrypt_Text_TripleDes(ByVal eString As String) As String
-        Dim des As New TripleDes
+        Dim des As New TripleDes(m_sKey, m_bytDES_IV)
 
         Dim sTemp As String
         sTemp = des.Decrypt(eString)
@@ -674,7 +674,7 @@ Partial Public Class frmMain
 
             Do Until sTemp.Length = 0
                 sChunk = sTemp.Substring(0, 1).ToString()
-                sChunk = Hex(Asc(sChunk.ToString()))
+                sChunk = Hex(Asc(sChunk.ToString())).PadLeft(2, "0"c)
                 sHexNum &= sChunk
 
                 sTemp = sTemp.Substring(1, sTemp.Length - 1) 'remove one character from the input

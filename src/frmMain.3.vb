@@ -281,7 +281,7 @@ Partial Public Class frmMain
         ElseIf cmbEncodeType.Text = "base64" Then
             ' ASCII encoding turns characters outside 0-127 into "?", so only ASCII text comes
             ' back unchanged.
-            Dim byteArray As Byte() = Encoding.ASCII.GetBytes(txtEncodePlainText.Text)
+            Dim byteArray As Byte() = System.Text.Encoding.ASCII.GetBytes(txtEncodePlainText.Text)
             txtEncodedText.Text = Convert.ToBase64String(byteArray)
         Else
             txtEncodedText.Text = Change_Raw_Encryption_2_Asc(txtEncodePlainText.Text)
@@ -300,7 +300,7 @@ Partial Public Class frmMain
             Dim Decoded As String
             ' Bytes that are ASCII are also valid UTF-8, so text encoded above decodes back the
             ' same way.
-            Decoded = Encoding.UTF8.GetString(dbytes)
+            Decoded = System.Text.Encoding.UTF8.GetString(dbytes)
             txtEncodePlainText.Text = Decoded
         Else
             txtEncodePlainText.Text = Change_Asc_Encryption_2_Raw(txtEncodedText.Text)
@@ -308,7 +308,12 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub cmdXoRReverseScramble_Click(sender As Object, e As EventArgs) Handles cmdXoRReverseScramble.Click
-
+        If txtPhraseBits.Text.Length = 0 Then Exit Sub
+        If txtXorDBits.Text.Length = 0 Then Exit Sub
+        ' XOR is its own inverse. The final byte that Create_Binary_From_String leaves off, the
+        ' high byte of the last character, is restored before the bits are read back as text.
+        txtPlainTexttoBits.Text = XoR_BitStrings(txtPhraseBits.Text, txtXorDBits.Text)
+        txtXoRPlainText.Text = Bits_To_String(txtPlainTexttoBits.Text & "00000000")
     End Sub
 
     ''' <summary>
