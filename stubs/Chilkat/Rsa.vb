@@ -17,6 +17,7 @@ Public Class Rsa
     Public Function GenerateKey(ByVal numBits As Integer) As Boolean
         Try
             m_key = New RSACryptoServiceProvider(numBits)
+            ' The key is made when it is first used, so a size that .NET refuses fails here.
             m_key.ExportParameters(True)
             Return True
         Catch ex As Exception
