@@ -26,12 +26,8 @@ Public Class ChilKatRSA
 
     Public Function Encrypt_Plain_Text(ByVal sPlainText As String, ByVal sKey As String, ByVal bUsePrivateKey As Boolean) As String
         If Not Load_Key(sKey, bUsePrivateKey) Then Return m_rsa.LastErrorText
-        Dim bytPlain As Byte() = Encoding.UTF8.GetBytes(sPlainText)
-        Dim iBlockLen As Integer = iKeySize \ 8 - 11
         Dim lstBlocks As New List(Of String)
-        For iPos As Integer = 0 To bytPlain.Length - 1 Step iBlockLen
-            Dim bytBlock(Math.Min(iBlockLen, bytPlain.Length - iPos) - 1) As Byte
-            Array.Copy(bytPlain, iPos, bytBlock, 0, bytBlock.Length)
+        For Each bytBlock As Byte() In RSA.Split_Blocks(Encoding.UTF8.GetBytes(sPlainText), iKeySize \ 8 - 11)
             Dim sBlock As String = m_rsa.EncryptBytesENC(bytBlock, bUsePrivateKey)
             If sBlock Is Nothing Then Return m_rsa.LastErrorText
             lstBlocks.Add(sBlock)

@@ -56,14 +56,23 @@ Public Class RSA
 
     Private Function Process_Blocks(ByVal bytData As Byte(), ByVal iBlockLen As Integer, ByVal fnBlock As Func(Of Byte(), Byte())) As Byte()
         Using msOut As New MemoryStream()
-            For iPos As Integer = 0 To bytData.Length - 1 Step iBlockLen
-                Dim bytBlock(Math.Min(iBlockLen, bytData.Length - iPos) - 1) As Byte
-                Array.Copy(bytData, iPos, bytBlock, 0, bytBlock.Length)
+            For Each bytBlock As Byte() In Split_Blocks(bytData, iBlockLen)
                 Dim bytOut As Byte() = fnBlock(bytBlock)
                 msOut.Write(bytOut, 0, bytOut.Length)
             Next
             Return msOut.ToArray()
         End Using
+    End Function
+
+    ''' <summary>The bytes in blocks of iBlockLen, the last one shorter where they do not fill it.</summary>
+    Friend Shared Function Split_Blocks(ByVal bytData As Byte(), ByVal iBlockLen As Integer) As List(Of Byte())
+        Dim lstBlocks As New List(Of Byte())
+        For iPos As Integer = 0 To bytData.Length - 1 Step iBlockLen
+            Dim bytBlock(Math.Min(iBlockLen, bytData.Length - iPos) - 1) As Byte
+            Array.Copy(bytData, iPos, bytBlock, 0, bytBlock.Length)
+            lstBlocks.Add(bytBlock)
+        Next
+        Return lstBlocks
     End Function
 
 End Class
