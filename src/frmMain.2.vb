@@ -413,6 +413,7 @@ Partial Public Class frmMain
         If cmbEncryptAlg.SelectedIndex = 0 Then
             'Rijndael
             txtECryptInfo.Text &= "Type: Rijndael" & Environment.NewLine
+            If Not Check_IV_AES() Then Exit Sub
             Do
                 sTemp = Decrypt_Text_Rijndael(sTemp)
                 vCounter += 1
@@ -422,6 +423,7 @@ Partial Public Class frmMain
         ElseIf cmbEncryptAlg.SelectedIndex = 1 Then
             'Triple DES
             txtECryptInfo.Text &= "Type: DES" & Environment.NewLine
+            If Not Check_IV_DES() Then Exit Sub
             Do
                 sTemp = Decrypt_Text_TripleDes(sTemp)
                 vCounter += 1

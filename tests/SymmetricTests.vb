@@ -37,6 +37,26 @@ Public Class SymmetricTests
     End Sub
 
     <Fact>
+    Public Sub A_Rijndael_cipher_decrypts_in_a_new_start_with_the_same_key()
+        Dim sText As String, sCipher As String
+        Using form As frmMain = Open_Tab("symmetric")
+            form.chkEncrypt2ClipBoard.Checked = False
+            form.CmdTextSynThree.PerformClick()
+            sText = form.txtSymetricPlainText.Text
+            sCipher = Encrypt(form, "Tr41ner-Key-2026")
+        End Using
+        Using form As frmMain = Open_Tab("symmetric")
+            ' Typed into the key box, then left for the cipher box, as a user does.
+            form.txtSymmetricKey.Focus()
+            form.txtSymmetricKey.Text = "Tr41ner-Key-2026"
+            form.txtSymetricCipherText.Focus()
+            form.txtSymetricCipherText.Text = sCipher
+            form.cmdDecrypt.PerformClick()
+            Assert.Equal(sText, form.txtSymetricPlainText.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Decrypt_Clipboard_decrypts_what_Send_2_Clipboard_put_there()
         Using form As frmMain = Open_Tab("symmetric")
             form.chkEncrypt2ClipBoard.Checked = True
