@@ -15,58 +15,62 @@ Public Class PGPBounce
     Private _mPassPhrase As String = "<passwoid>"
 
     Public Function Decrypt(ByVal srcPath As String, ByVal dstPath As String) As Boolean
-        ' GetDecoderStream accepts both ASCII-armored and binary input.
-        Dim s As Stream = PgpUtilities.GetDecoderStream(File.OpenRead(srcPath))
-        Dim pgpF As PgpObjectFactory = New PgpObjectFactory(s)
-        Dim encD As PgpPublicKeyEncryptedData = Nothing
-        Dim asymmetricKey As PgpPrivateKey = Nothing
+        Using srcStream As Stream = File.OpenRead(srcPath)
+            ' GetDecoderStream accepts both ASCII-armored and binary input.
+            Dim s As Stream = PgpUtilities.GetDecoderStream(srcStream)
+            Dim pgpF As PgpObjectFactory = New PgpObjectFactory(s)
+            Dim encD As PgpPublicKeyEncryptedData = Nothing
+            Dim asymmetricKey As PgpPrivateKey = Nothing
+            Dim encList As PgpEncryptedDataList = GetEncryptedDataList(pgpF)
+            If encList Is Nothing Then Return False
 
-        ' The first recipient entry whose key ID exists in the private key ring wins, so a message
-        ' sent to several recipients decrypts with whichever of their keys this ring holds.
-        For Each pbe As PgpPublicKeyEncryptedData In GetEncryptedDataList(pgpF).GetEncryptedDataObjects()
-            asymmetricKey = ReadPrivateKey(pbe.KeyId)
+            ' The first recipient entry whose key ID exists in the private key ring wins, so a message
+            ' sent to several recipients decrypts with whichever of their keys this ring holds.
+            For Each pbe As PgpPublicKeyEncryptedData In encList.GetEncryptedDataObjects()
+                asymmetricKey = ReadPrivateKey(pbe.KeyId)
 
-            If Not (asymmetricKey Is Nothing) Then
-                encD = pbe
-                Exit For
-            End If
-        Next
+                If Not (asymmetricKey Is Nothing) Then
+                    encD = pbe
+                    Exit For
+                End If
+            Next
 
-        ' encD is set only together with asymmetricKey, so past this check it holds the packet
-        ' that the found key can open.
-        If asymmetricKey Is Nothing Then Return False
+            ' encD is set only together with asymmetricKey, so past this check it holds the packet
+            ' that the found key can open.
+            If asymmetricKey Is Nothing Then Return False
 
-        With encD
-            Dim clear As Stream = .GetDataStream(asymmetricKey)
-            pgpF = New PgpObjectFactory(clear)
+            With encD
+                Dim clear As Stream = .GetDataStream(asymmetricKey)
+                pgpF = New PgpObjectFactory(clear)
 
-            Dim pgpFact As PgpObject = pgpF.NextPgpObject()
+                Dim pgpFact As PgpObject = pgpF.NextPgpObject()
 
-            ' Compression is optional, so the literal data may sit inside a compressed packet, and
-            ' the factory is rebuilt over the decompressed stream before searching.
-            If TypeOf pgpFact Is PgpCompressedData Then
-                pgpF = New PgpObjectFactory(DirectCast(pgpFact, PgpCompressedData).GetDataStream())
-                pgpFact = pgpF.NextPgpObject()
-            End If
+                ' Compression is optional, so the literal data may sit inside a compressed packet, and
+                ' the factory is rebuilt over the decompressed stream before searching.
+                If TypeOf pgpFact Is PgpCompressedData Then
+                    pgpF = New PgpObjectFactory(DirectCast(pgpFact, PgpCompressedData).GetDataStream())
+                    pgpFact = pgpF.NextPgpObject()
+                End If
 
-            ' Skips any packets ahead of the literal data and returns False if the stream ends
-            ' first, in which case dstPath is never created.
-            While Not (TypeOf pgpFact Is PgpLiteralData)
-                pgpFact = pgpF.NextPgpObject()
+                ' Skips any packets ahead of the literal data and returns False if the stream ends
+                ' first, in which case dstPath is never created.
+                While Not (TypeOf pgpFact Is PgpLiteralData)
+                    pgpFact = pgpF.NextPgpObject()
 
-                If pgpFact Is Nothing Then Return False
-            End While
+                    If pgpFact Is Nothing Then Return False
+                End While
 
-            Dim data As PgpLiteralData = DirectCast(pgpFact, PgpLiteralData)
+                Dim data As PgpLiteralData = DirectCast(pgpFact, PgpLiteralData)
 
-            ' File.Create overwrites an existing file at dstPath.
-            Dim outputStream As Stream = File.Create(dstPath)
-            Dim inputStream As Stream = data.GetInputStream()
-            Streams.PipeAll(inputStream, outputStream)
-            outputStream.Close()
-        End With
+                ' File.Create overwrites an existing file at dstPath.
+                Using outputStream As Stream = File.Create(dstPath)
+                    Dim inputStream As Stream = data.GetInputStream()
+                    Streams.PipeAll(inputStream, outputStream)
+                End Using
+            End With
 
-        Return True
+            Return True
+        End Using
     End Function
 
     Private Function GetEncryptedDataList(ByVal pof As PgpObjectFactory) As PgpEncryptedDataList
@@ -86,7 +90,7 @@ Public Class PGPBounce
     Private Function ReadPublicKey(Optional ByVal useEmbedded As Boolean = False) As PgpPublicKey
         If useEmbedded Then
             Using s As Stream = Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(GetAssemblyName() & ".MyKey - Public.asc")
-                Dim pgpS As PgpSecretKeyRingBundle = New PgpSecretKeyRingBundle(PgpUtilities.GetDecoderStream(s))
+                Dim pgpS As PgpPublicKeyRingBundle = New PgpPublicKeyRingBundle(PgpUtilities.GetDecoderStream(s))
 
                 For Each kRing As PgpPublicKeyRing In pgpS.GetKeyRings()
                     For Each k As PgpPublicKey In kRing.GetPublicKeys()

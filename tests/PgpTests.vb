@@ -68,17 +68,19 @@ Public Class PgpTests
     <Fact>
     Public Sub PGPBounce_Decrypt_opens_a_file_sent_to_its_key_ring_only()
         Dim keyRing As PgpSecretKeyRing = New_Key_Ring("<passwoid>")
+        Dim otherKey As PgpPublicKey = New_Key_Ring("other").GetPublicKey()
         Using fileOut As Stream = File.Create("C:\KEYS\Private.asc"), armored As New ArmoredOutputStream(fileOut)
             keyRing.Encode(armored)
         End Using
         Dim bytPlain As Byte() = Text.Encoding.UTF8.GetBytes("first line" & vbLf & "second line" & vbLf & "third line" & vbLf)
-        Encrypt_File(bytPlain, keyRing.GetPublicKey(), "to-ring.asc")
+        Encrypt_File(bytPlain, keyRing.GetPublicKey(), "message.asc")
         File.Delete("plain.out")
-        Assert.True(New PGPBounce().Decrypt("to-ring.asc", "plain.out"))
+        Assert.True(New PGPBounce().Decrypt("message.asc", "plain.out"))
         Assert.Equal(bytPlain, File.ReadAllBytes("plain.out"))
 
-        Encrypt_File(bytPlain, New_Key_Ring("other").GetPublicKey(), "to-other.asc")
-        Assert.False(New PGPBounce().Decrypt("to-other.asc", "other.out"))
+        ' Decrypt has closed the file it read, so it can be written again.
+        Encrypt_File(bytPlain, otherKey, "message.asc")
+        Assert.False(New PGPBounce().Decrypt("message.asc", "other.out"))
         Assert.False(File.Exists("other.out"))
     End Sub
 
