@@ -278,7 +278,7 @@ Partial Public Class frmMain
                 MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
-        txtECryptInfo.Text &= "Key Length: " & mc_sKeyDefault.Length & Environment.NewLine
+        txtECryptInfo.Text &= "Key Length: " & m_sKey.Length & Environment.NewLine
 
         lblSymmetricCalcTime.Text = "Encryption in progess - Please wait...."
         lblSymmetricCalcTime.Refresh()
@@ -384,7 +384,7 @@ Partial Public Class frmMain
             txtECryptInfo.Text = "Error: No text found on in cypher text box."
         End If
 
-        txtECryptInfo.Text &= "Key Length: " & mc_sKeyDefault.Length & Environment.NewLine
+        txtECryptInfo.Text &= "Key Length: " & m_sKey.Length & Environment.NewLine
         txtECryptInfo.Text &= "Passes: " & (cmbPasses.SelectedIndex + 1).ToString & Environment.NewLine
         If cmbOuputType.SelectedIndex = 1 Then
             'is decimal

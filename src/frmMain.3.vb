@@ -310,16 +310,14 @@ Partial Public Class frmMain
     Private Sub cmdXoRReverseScramble_Click(sender As Object, e As EventArgs) Handles cmdXoRReverseScramble.Click
         If txtPhraseBits.Text.Length = 0 Then Exit Sub
         If txtXorDBits.Text.Length = 0 Then Exit Sub
-        ' XOR is its own inverse. The final byte that Create_Binary_From_String leaves off, the
-        ' high byte of the last character, is restored before the bits are read back as text.
+        ' XOR is its own inverse.
         txtPlainTexttoBits.Text = XoR_BitStrings(txtPhraseBits.Text, txtXorDBits.Text)
-        txtXoRPlainText.Text = Bits_To_String(txtPlainTexttoBits.Text & "00000000")
+        txtXoRPlainText.Text = Bits_To_String(txtPlainTexttoBits.Text)
     End Sub
 
     ''' <summary>
-    ''' Writes 8 bits for each UTF-16LE byte except the final one. For example, "Hi" gives 4 bytes,
-    ''' 3 of which are kept, for 24 bits. In general n characters give 16n-8 bits, always a multiple
-    ''' of 8.
+    ''' Writes 8 bits for each UTF-16LE byte. For example, "Hi" gives 4 bytes, for 32 bits. In
+    ''' general n characters give 16n bits, always a multiple of 16.
     ''' </summary>
     Private Function Create_Binary_From_String(thetext As String) As String
         'Created 02/13/2020
@@ -330,8 +328,7 @@ Partial Public Class frmMain
         Dim iLoopCount As Integer
         iLoopCount = 0
         For Each eachbyte In byteArray
-            If iLoopCount < byteArray.Length - 1 Then
-                'last is the empty end
+            If iLoopCount < byteArray.Length Then
                 Dim strTemp As String = Convert.ToString(eachbyte, 2).PadLeft(8, "0"c)
                 returnstring += strTemp
             End If
@@ -444,7 +441,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Get_CRL_Lists()
-        Dim strServer As Object = txtPath2check.Text
+        ' The form's controls and message boxes are reached through Invoke, which runs them on the
+        ' UI thread also when the threaded scan runs this method on its worker.
+        Dim strServer As Object = Invoke(New Func(Of String)(Function() txtPath2check.Text))
         Dim cert As New Chilkat.Cert()
         Dim Counter As Integer = 0
         Dim files() As String = Nothing
@@ -456,10 +455,10 @@ Partial Public Class frmMain
             files = Directory.GetFiles(CStr(strServer), "*.exe", SearchOption.TopDirectoryOnly)
             ' The default button is No, so pressing Enter cancels the scan. Only .exe files
             ' directly in the folder are counted, not subfolders.
-            If vbNo = MessageBox.Show("This may take very long time to get all certs for " & files.Length.ToString & " items to check. Do you want to continue?", "Long time....",
-                                       MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) Then Exit Sub
+            If vbNo = Invoke(New Func(Of DialogResult)(Function() MessageBox.Show("This may take very long time to get all certs for " & files.Length.ToString & " items to check. Do you want to continue?", "Long time....",
+                                       MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2))) Then Exit Sub
         Catch errormsg As Exception
-            MessageBox.Show("Error: " & errormsg.Message, "Cert Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Invoke(New MethodInvoker(Sub() MessageBox.Show("Error: " & errormsg.Message, "Cert Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)))
             Exit Sub
         End Try
         For Each Fil As String In files
@@ -473,19 +472,21 @@ Partial Public Class frmMain
                 chain = cert.GetCertChain()
                 If cert.LastMethodSuccess = True Then
                     Dim k As Integer
-                    For k = 0 To chain.NumCerts Step 2
+                    For k = 0 To chain.NumCerts - 1
                         If CancelMarker Then Exit Sub
                         Dim cert2 As Chilkat.Cert
                         cert2 = chain.GetCert(k)
                         If cert2 Is Nothing = False Then
-                            txtCRLPaths.Text += cert2.ToString & Environment.NewLine
+                            Invoke(New MethodInvoker(Sub() txtCRLPaths.Text += cert2.ToString & Environment.NewLine))
                         End If
                     Next
                 End If
             End If
             Counter += 1
-            lblCertProcess.Text = "Processing " & Counter.ToString & " of " & files.Length.ToString & " items."
-            lblCertProcess.Refresh()
+            Invoke(New MethodInvoker(Sub()
+                                         lblCertProcess.Text = "Processing " & Counter.ToString & " of " & files.Length.ToString & " items."
+                                         lblCertProcess.Refresh()
+                                     End Sub))
             ' On the button path this loop runs on the UI thread. DoEvents every 10 files is what
             ' lets a click on CmdCancelCertGet set CancelMarker during the scan.
             If (Counter Mod 10) = 0 Then Application.DoEvents()
@@ -552,10 +553,15 @@ Partial Public Class frmMain
     Private Sub CmdThreadedGetCRLs_Click(sender As Object, e As EventArgs) Handles CmdThreadedGetCRLs.Click
         cmdGetCRLs.Enabled = False
         CmdThreadedGetCRLs.Enabled = False
-        Dim thethread As New System.Threading.Thread(AddressOf Get_CRL_Lists)
+        ' The buttons come back when the scan has ended, so one scan runs at a time.
+        Dim thethread As New System.Threading.Thread(Sub()
+                                                         Get_CRL_Lists()
+                                                         Invoke(New MethodInvoker(Sub()
+                                                                                      cmdGetCRLs.Enabled = True
+                                                                                      CmdThreadedGetCRLs.Enabled = True
+                                                                                  End Sub))
+                                                     End Sub)
         thethread.Start()
-        cmdGetCRLs.Enabled = True
-        CmdThreadedGetCRLs.Enabled = True
     End Sub
 
     ''' <summary>

@@ -62,7 +62,8 @@ Partial Public Class frmMain
 
         ' NumericUpDown.Value is a Decimal and is converted to Integer here.
         Dim IterationCount As Integer = NumUpDwnPBKDF.Value
-        Dim L As Integer = 192
+        ' PBKDF1 gives at most one hash's length: 160 bits for SHA-1.
+        Dim L As Integer = 160
         Dim Encoder As String = "hex"
         Dim vDk As String = pbkdf.Pbkdf1(Passwords, Passwd, Digest, Salt, IterationCount, L, Encoder)
         TxtPBKDFSaltSha1.Text = vDk

@@ -27,6 +27,12 @@ Public Class SymmetricTests
             form.cmdDecrypt.PerformClick()
             Assert.Equal(sText, form.txtSymetricPlainText.Text)
 
+            ' Decrypt reads the IV boxes: with other IVs the same key does not give the text back.
+            form.txtIV.Text = "1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16"
+            form.txtDesIV2_Key.Text = "1, 2, 3, 4, 5, 6, 7, 8"
+            form.cmdDecrypt.PerformClick()
+            Assert.NotEqual(sText, form.txtSymetricPlainText.Text)
+
             ' Random Pwd sets another key, with which the same cipher text does not decrypt.
             form.CmdSetRandomPassword.PerformClick()
             form.txtSymetricCipherText.Text = sCipher

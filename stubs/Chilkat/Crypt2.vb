@@ -5,8 +5,7 @@ Imports System.Text
 Public Class Crypt2
 
     ''' <summary>
-    ''' PBKDF1 (RFC 2898 5.1). PasswordDeriveBytes gives the RFC's bytes up to the hash length and
-    ''' extends the key past it, as a 192-bit key from SHA-1 needs.
+    ''' PBKDF1 (RFC 2898 5.1). PasswordDeriveBytes gives the RFC's bytes up to the hash length.
     ''' </summary>
     Public Function Pbkdf1(ByVal password As String, ByVal charset As String, ByVal hashAlg As String, ByVal salt As String,
                            ByVal iterationCount As Integer, ByVal outputKeyBitLen As Integer, ByVal encodingMode As String) As String
