@@ -109,7 +109,7 @@ Partial Class frmMain
         Me.Label7 = New System.Windows.Forms.Label()
         Me.cmbEncodeType = New System.Windows.Forms.ComboBox()
         Me.txtEncodePlainText = New System.Windows.Forms.TextBox()
-        Me.cmdDecodeBase64 = New System.Windows.Forms.Button()
+        Me.cmdDecode = New System.Windows.Forms.Button()
         Me.cmdEncode = New System.Windows.Forms.Button()
         Me.anXoR = New System.Windows.Forms.TabPage()
         Me.CmdClearXORCacl = New System.Windows.Forms.Button()
@@ -142,7 +142,7 @@ Partial Class frmMain
         Me.txtPath2check = New System.Windows.Forms.TextBox()
         Me.txtCRLPaths = New System.Windows.Forms.TextBox()
         Me.TabPasswords = New System.Windows.Forms.TabPage()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.CmdNewSalt = New System.Windows.Forms.Button()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.Label40 = New System.Windows.Forms.Label()
         Me.CmdRunPassword = New System.Windows.Forms.Button()
@@ -1206,7 +1206,7 @@ Partial Class frmMain
         Me.Encoding.Controls.Add(Me.Label7)
         Me.Encoding.Controls.Add(Me.cmbEncodeType)
         Me.Encoding.Controls.Add(Me.txtEncodePlainText)
-        Me.Encoding.Controls.Add(Me.cmdDecodeBase64)
+        Me.Encoding.Controls.Add(Me.cmdDecode)
         Me.Encoding.Controls.Add(Me.cmdEncode)
         Me.Encoding.Location = New System.Drawing.Point(4, 22)
         Me.Encoding.Name = "Encoding"
@@ -1291,21 +1291,21 @@ Partial Class frmMain
         Me.txtEncodePlainText.Size = New System.Drawing.Size(622, 218)
         Me.txtEncodePlainText.TabIndex = 23
         '
-        'cmdDecodeBase64
+        'cmdDecode
         '
-        Me.cmdDecodeBase64.BackColor = System.Drawing.Color.Olive
-        Me.cmdDecodeBase64.FlatAppearance.BorderColor = System.Drawing.Color.Fuchsia
-        Me.cmdDecodeBase64.FlatAppearance.BorderSize = 2
-        Me.cmdDecodeBase64.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.cmdDecodeBase64.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Magenta
-        Me.cmdDecodeBase64.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.cmdDecodeBase64.ForeColor = System.Drawing.Color.Yellow
-        Me.cmdDecodeBase64.Location = New System.Drawing.Point(458, 253)
-        Me.cmdDecodeBase64.Name = "cmdDecodeBase64"
-        Me.cmdDecodeBase64.Size = New System.Drawing.Size(125, 30)
-        Me.cmdDecodeBase64.TabIndex = 22
-        Me.cmdDecodeBase64.Text = "DeCode"
-        Me.cmdDecodeBase64.UseVisualStyleBackColor = False
+        Me.cmdDecode.BackColor = System.Drawing.Color.Olive
+        Me.cmdDecode.FlatAppearance.BorderColor = System.Drawing.Color.Fuchsia
+        Me.cmdDecode.FlatAppearance.BorderSize = 2
+        Me.cmdDecode.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.cmdDecode.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Magenta
+        Me.cmdDecode.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.cmdDecode.ForeColor = System.Drawing.Color.Yellow
+        Me.cmdDecode.Location = New System.Drawing.Point(458, 253)
+        Me.cmdDecode.Name = "cmdDecode"
+        Me.cmdDecode.Size = New System.Drawing.Size(125, 30)
+        Me.cmdDecode.TabIndex = 22
+        Me.cmdDecode.Text = "DeCode"
+        Me.cmdDecode.UseVisualStyleBackColor = False
         '
         'cmdEncode
         '
@@ -1648,7 +1648,7 @@ Partial Class frmMain
         '
         Me.TabPasswords.Controls.Add(Me.Label29)
         Me.TabPasswords.Controls.Add(Me.TxtBasicSha2)
-        Me.TabPasswords.Controls.Add(Me.Button1)
+        Me.TabPasswords.Controls.Add(Me.CmdNewSalt)
         Me.TabPasswords.Controls.Add(Me.Label41)
         Me.TabPasswords.Controls.Add(Me.Label40)
         Me.TabPasswords.Controls.Add(Me.CmdRunPassword)
@@ -1678,14 +1678,14 @@ Partial Class frmMain
         Me.TabPasswords.Text = "Passwords"
         Me.TabPasswords.UseVisualStyleBackColor = True
         '
-        'Button1
+        'CmdNewSalt
         '
-        Me.Button1.Location = New System.Drawing.Point(258, 84)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(86, 28)
-        Me.Button1.TabIndex = 90
-        Me.Button1.Text = "New SALT"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.CmdNewSalt.Location = New System.Drawing.Point(258, 84)
+        Me.CmdNewSalt.Name = "CmdNewSalt"
+        Me.CmdNewSalt.Size = New System.Drawing.Size(86, 28)
+        Me.CmdNewSalt.TabIndex = 90
+        Me.CmdNewSalt.Text = "New SALT"
+        Me.CmdNewSalt.UseVisualStyleBackColor = True
         '
         'Label41
         '

@@ -5,7 +5,7 @@ Imports System.Text
 Partial Public Class frmMain
     Inherits Form
 
-    Private Sub cmdGenKeys_Click(sender As Object, e As EventArgs) Handles cmdGenRSAKeys.Click
+    Private Sub cmdGenRSAKeys_Click(sender As Object, e As EventArgs) Handles cmdGenRSAKeys.Click
         'Created: 01/28/2020
         lblDotNetCalcTime.Text = "Generating - Please wait...."
         ' Refresh repaints the label now, because the UI thread is blocked until key generation
@@ -154,14 +154,14 @@ Partial Public Class frmMain
         lblFullRsaCalcTime.Text = "ms: " & stpWatch.Elapsed.TotalMilliseconds
     End Sub
 
-    Private Sub cmdSaveFullRSAKeys_click(sender As Object, e As EventArgs) Handles cmdSaveFullRSAKeys.Click
-        Dim myKeyFile As String = IO.Path.Combine(mc_kEYS_PATH, mc_FULLRSAPUBLIC)
+    Private Sub cmdSaveFullRSAKeys_Click(sender As Object, e As EventArgs) Handles cmdSaveFullRSAKeys.Click
+        Dim myKeyFile As String = IO.Path.Combine(mc_KEYS_PATH, mc_FULLRSAPUBLIC)
         Dim returnValue As Boolean = True
         ' Public and private saves each have their own Try, so a failed public write still lets
         ' the private key be saved. Either failure sets returnValue to False, which suppresses the
         ' success message.
         Try
-            If Not Directory.Exists(mc_kEYS_PATH) Then Directory.CreateDirectory(mc_kEYS_PATH)
+            If Not Directory.Exists(mc_KEYS_PATH) Then Directory.CreateDirectory(mc_KEYS_PATH)
             ' An empty key box skips both the delete and the write, so a file saved earlier stays
             ' on disk.
             If txtFullRSAPublic.Text.Length > 0 Then
@@ -173,7 +173,7 @@ Partial Public Class frmMain
             MessageBox.Show("Problem Saving Public Keys: " & myerror.Message)
         End Try
         Try
-            myKeyFile = IO.Path.Combine(mc_kEYS_PATH, mc_FULLRSAPRIVATE)
+            myKeyFile = IO.Path.Combine(mc_KEYS_PATH, mc_FULLRSAPRIVATE)
             If txtFullRSAPrivate.Text.Length > 0 Then
                 If File.Exists(myKeyFile) Then File.Delete(myKeyFile)
                 My.Computer.FileSystem.WriteAllText(myKeyFile, txtFullRSAPrivate.Text, False)
@@ -193,7 +193,7 @@ Partial Public Class frmMain
         txtFullRSACipher.Text = ""
         txtFullRSAPrivate.Text = ""
         txtFullRSAPublic.Text = ""
-        Dim myKeyFile As String = IO.Path.Combine(mc_kEYS_PATH, mc_FULLRSAPUBLIC)
+        Dim myKeyFile As String = IO.Path.Combine(mc_KEYS_PATH, mc_FULLRSAPUBLIC)
         If File.Exists(myKeyFile) Then
             Dim mykeyString As String = My.Computer.FileSystem.ReadAllText(myKeyFile)
             If Not String.IsNullOrEmpty(mykeyString) Then
@@ -204,7 +204,7 @@ Partial Public Class frmMain
                 txtFullRSAPublic.Text = "Public File Empty?"
             End If
         End If
-        myKeyFile = IO.Path.Combine(mc_kEYS_PATH, mc_FULLRSAPRIVATE)
+        myKeyFile = IO.Path.Combine(mc_KEYS_PATH, mc_FULLRSAPRIVATE)
         If File.Exists(myKeyFile) Then
             Dim mykeyString As String = My.Computer.FileSystem.ReadAllText(myKeyFile)
             If Not String.IsNullOrEmpty(mykeyString) Then
@@ -271,7 +271,7 @@ Partial Public Class frmMain
         txtDHOutPut.Text = dhCalc.processoutput
     End Sub
 
-    Private Sub cmdEncode_Click_1(sender As Object, e As EventArgs) Handles cmdEncode.Click
+    Private Sub cmdEncode_Click(sender As Object, e As EventArgs) Handles cmdEncode.Click
         'Created: 02/11/2020
         If txtEncodePlainText.Text.Length = 0 Then Exit Sub
         ' The match is exact and case-sensitive. Any value other than "hex" or "base64" uses the
@@ -288,7 +288,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub cmdDecodeBase64_Click(sender As Object, e As EventArgs) Handles cmdDecodeBase64.Click
+    Private Sub cmdDecode_Click(sender As Object, e As EventArgs) Handles cmdDecode.Click
         'Created: 02/11/2020
         If txtEncodedText.Text.Length = 0 Then Exit Sub
         If cmbEncodeType.Text = "hex" Then

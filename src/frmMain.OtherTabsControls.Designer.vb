@@ -7,7 +7,7 @@ Partial Class frmMain
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label13 As System.Windows.Forms.Label
-    Friend WithEvents cmdDecodeBase64 As System.Windows.Forms.Button
+    Friend WithEvents cmdDecode As System.Windows.Forms.Button
     Friend WithEvents cmdEncode As System.Windows.Forms.Button
     Friend WithEvents lblSymmetricCalcTime As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label

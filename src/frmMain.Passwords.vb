@@ -16,7 +16,7 @@ Partial Public Class frmMain
             Salt = GeneratePassword(8, 8)
         End If
         Dim Buffer As String
-        Dim C1 As SHA256CryptoServiceProvider
+        Dim Sha2 As SHA256CryptoServiceProvider
         Dim Sha As SHA1CryptoServiceProvider
         Dim ConBin() As Byte
         Sha = New Security.Cryptography.SHA1CryptoServiceProvider
@@ -32,10 +32,10 @@ Partial Public Class frmMain
         Next
         TxtBasicSha1.Text = Buffer.ToUpper
         'Sha2 SHA256 Conversion
-        C1 = New Security.Cryptography.SHA256CryptoServiceProvider
+        Sha2 = New Security.Cryptography.SHA256CryptoServiceProvider
         Buffer = ""
         ConBin = System.Text.Encoding.ASCII.GetBytes(Passwords)
-        ConBin = C1.ComputeHash(ConBin)
+        ConBin = Sha2.ComputeHash(ConBin)
         For Each Valore As Byte In ConBin
             Buffer = Buffer + Valore.ToString("x2")
         Next
@@ -53,8 +53,7 @@ Partial Public Class frmMain
         'now Compute PBKDF1
         Dim pbkdf As New Chilkat.Crypt2()
 
-        ' This is the character set for the password's bytes, not a password.
-        Dim Passwd As String = "ansi"
+        Dim Charset As String = "ansi"
         Dim Digest As String = "sha1"
         ' Writing the salt used back to both boxes lets a generated salt be seen and reused.
         TxtSALTBasic.Text = Salt
@@ -65,7 +64,7 @@ Partial Public Class frmMain
         ' PBKDF1 gives at most one hash's length: 160 bits for SHA-1.
         Dim L As Integer = 160
         Dim Encoder As String = "hex"
-        Dim vDk As String = pbkdf.Pbkdf1(Passwords, Passwd, Digest, Salt, IterationCount, L, Encoder)
+        Dim vDk As String = pbkdf.Pbkdf1(Passwords, Charset, Digest, Salt, IterationCount, L, Encoder)
         TxtPBKDFSaltSha1.Text = vDk
     End Sub
 
@@ -73,7 +72,7 @@ Partial Public Class frmMain
         TxtPasswords.Text = GeneratePassword(2, 16)
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub CmdNewSalt_Click(sender As Object, e As EventArgs) Handles CmdNewSalt.Click
         TxtSALTBasic.Text = GeneratePassword(8, 8)
         TxtPBKDFSalt.Text = TxtSALTBasic.Text
     End Sub

@@ -32,7 +32,7 @@ Partial Class frmMain
     Friend WithEvents Label40 As Label
     Friend WithEvents Label35 As Label
     Friend WithEvents TxtPBKDFSalt As TextBox
-    Friend WithEvents Button1 As Button
+    Friend WithEvents CmdNewSalt As Button
     Friend WithEvents Label29 As Label
     Friend WithEvents TxtBasicSha2 As TextBox
 End Class

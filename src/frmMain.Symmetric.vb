@@ -7,8 +7,8 @@ Imports System.Diagnostics
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private m_bytIVAES_IV_SecKey As Byte() = {&H1A, &HBF, &H21, &H11, &H8A, &H6E, &H2E, &H2E,
-                                              &H91, &H00, &H0E, &H34, &H42, &HD8, &H42, &H6E}
+    Private m_bytAES_IV As Byte() = {&H1A, &HBF, &H21, &H11, &H8A, &H6E, &H2E, &H2E,
+                                     &H91, &H00, &H0E, &H34, &H42, &HD8, &H42, &H6E}
 
     Private m_bytDES_IV As Byte() = {&H41, &H6E, &H44, &H1A, &H45, &HB2, &HC8, &HDB}
 
@@ -67,14 +67,14 @@ Partial Public Class frmMain
     Private Function Decrypt_Text_Rijndael(ByVal eString As String) As String
         Dim rij As New Rijndael
         Dim sTemp As String
-        sTemp = rij.DecryptString128Bit(eString, m_sKey, m_bytIVAES_IV_SecKey)
+        sTemp = rij.DecryptString128Bit(eString, m_sKey, m_bytAES_IV)
         Return sTemp
     End Function
 
     Private Function Encrypt_Text_Rijndael(ByVal eString As String) As String
         Dim sTemp As String
         Dim rij As New Rijndael
-        sTemp = rij.EncryptString128Bit(eString, m_sKey, m_bytIVAES_IV_SecKey)
+        sTemp = rij.EncryptString128Bit(eString, m_sKey, m_bytAES_IV)
         Return sTemp
     End Function
 
@@ -117,14 +117,14 @@ Partial Public Class frmMain
         'First remove the spaces
         Dim sTemp As String = txtIV.Text.Replace(" ", "")
         Dim sSplit() As String = sTemp.Split(","c)
-        m_bytIVAES_IV_SecKey = New Byte((vNumBlocks - 1)) {}
+        m_bytAES_IV = New Byte((vNumBlocks - 1)) {}
         Dim x As Integer
         Dim vTotalBytes As Integer
-        vTotalBytes = m_bytIVAES_IV_SecKey.Length
+        vTotalBytes = m_bytAES_IV.Length
         vTotalBytes -= 1
         For x = 0 To vTotalBytes
             'Stores the IV for Encryption/Decryption
-            m_bytIVAES_IV_SecKey(x) = Byte.Parse(sSplit(x))
+            m_bytAES_IV(x) = Byte.Parse(sSplit(x))
         Next
 
         Return mbReturn
@@ -236,10 +236,10 @@ Partial Public Class frmMain
 
         If cmbEncryptAlg.Text.ToUpper.Contains("RIJ") Then
             'And now the array of bytes
-            m_bytIVAES_IV_SecKey = New Byte((vNumBlocks - 1)) {}
+            m_bytAES_IV = New Byte((vNumBlocks - 1)) {}
             'Stores the IV for Encryption/Decryption
-            For x = 0 To m_bytIVAES_IV_SecKey.Length - 1
-                m_bytIVAES_IV_SecKey(x) = Byte.Parse(sSplit(x))
+            For x = 0 To m_bytAES_IV.Length - 1
+                m_bytAES_IV(x) = Byte.Parse(sSplit(x))
             Next
         End If
 
@@ -482,8 +482,8 @@ Partial Public Class frmMain
         txtSymmetricKey.Text = mc_sKeyDefault
 
 
-        If Not Directory.Exists(mc_kEYS_PATH) Then
-            Directory.CreateDirectory(mc_kEYS_PATH)
+        If Not Directory.Exists(mc_KEYS_PATH) Then
+            Directory.CreateDirectory(mc_KEYS_PATH)
         End If
 
         With cmbDHIndex

@@ -35,7 +35,7 @@ Partial Public Class frmMain
     ''' This is an absolute folder on a fixed drive. The two key file names below only point to a
     ''' location once they are joined to it.
     ''' </summary>
-    Private Const mc_kEYS_PATH As String = "C:\KEYS"
+    Private Const mc_KEYS_PATH As String = "C:\KEYS"
     Private Const mc_FULLRSAPUBLIC As String = "FullRSAPublic.key"
     Private Const mc_FULLRSAPRIVATE As String = "FullRSAPrivate.key"
 

@@ -14,7 +14,7 @@ Public Class OtherTabsTests
             form.cmdEncode.PerformClick()
             Assert.StartsWith(sStart, form.txtEncodedText.Text)
             form.CmdEncodeClear.PerformClick()
-            form.cmdDecodeBase64.PerformClick()
+            form.cmdDecode.PerformClick()
             Assert.Equal(sText, form.txtEncodePlainText.Text)
         End Using
     End Sub
