@@ -51,37 +51,29 @@ Partial Public Class frmMain
     Private Function Encrypt_Text_TripleDes(ByVal eString As String) As String
         Dim des As New TripleDes(m_sKey, m_bytDES_IV)
 
-        Dim sEncrypt As String
-        sEncrypt = des.Encrypt(eString)
-        Return sEncrypt
+        Return des.Encrypt(eString)
     End Function
 
     Private Function Decrypt_Text_TripleDes(ByVal eString As String) As String
         Dim des As New TripleDes(m_sKey, m_bytDES_IV)
 
-        Dim sTemp As String
-        sTemp = des.Decrypt(eString)
-        Return sTemp
+        Return des.Decrypt(eString)
     End Function
 
     Private Function Decrypt_Text_Rijndael(ByVal eString As String) As String
         Dim rij As New Rijndael
-        Dim sTemp As String
-        sTemp = rij.DecryptString128Bit(eString, m_sKey, m_bytAES_IV)
-        Return sTemp
+        Return rij.DecryptString128Bit(eString, m_sKey, m_bytAES_IV)
     End Function
 
     Private Function Encrypt_Text_Rijndael(ByVal eString As String) As String
-        Dim sTemp As String
         Dim rij As New Rijndael
-        sTemp = rij.EncryptString128Bit(eString, m_sKey, m_bytAES_IV)
-        Return sTemp
+        Return rij.EncryptString128Bit(eString, m_sKey, m_bytAES_IV)
     End Function
 
     '-------------------------------------------------------------------------------
     Private Function Check_IV_AES() As Boolean
-        Dim mbReturn As Object = True
-        Dim vNumBlocks As Object = 16
+        Dim mbReturn As Boolean = True
+        Dim vNumBlocks As Integer = mc_AES_IV_len
         Dim sTest() As String
         'NOTE: Bool to unit test 0-255
         Dim i As Byte, bTest As Boolean
@@ -112,17 +104,14 @@ Partial Public Class frmMain
             Next
         End If
 
-        If Not CBool(mbReturn) Then Return False
+        If Not mbReturn Then Return False
 
         'First remove the spaces
         Dim sTemp As String = txtIV.Text.Replace(" ", "")
         Dim sSplit() As String = sTemp.Split(","c)
-        m_bytAES_IV = New Byte((vNumBlocks - 1)) {}
+        m_bytAES_IV = New Byte(vNumBlocks - 1) {}
         Dim x As Integer
-        Dim vTotalBytes As Integer
-        vTotalBytes = m_bytAES_IV.Length
-        vTotalBytes -= 1
-        For x = 0 To vTotalBytes
+        For x = 0 To m_bytAES_IV.Length - 1
             'Stores the IV for Encryption/Decryption
             m_bytAES_IV(x) = Byte.Parse(sSplit(x))
         Next
@@ -132,8 +121,8 @@ Partial Public Class frmMain
 
     '-------------------------------------------------------------------------------
     Private Function Check_IV_DES() As Boolean
-        Dim mbReturn As Object = True
-        Dim vNumBlocks As Object = 8
+        Dim mbReturn As Boolean = True
+        Dim vNumBlocks As Integer = mc_DES_IV_len
         Dim sTest() As String
         'NOTE: Bool to unit test 0-255
         Dim i As Byte, bTest As Boolean
@@ -164,19 +153,16 @@ Partial Public Class frmMain
             Next
         End If
 
-        If Not CBool(mbReturn) Then Return False
-
-        Dim sTemp As String = txtIV.Text.Replace(" ", "")
-        Dim sSplit() As String = sTemp.Split(","c)
+        If Not mbReturn Then Return False
 
         'First remove the spaces
-        sTemp = txtDesIV2_Key.Text.Replace(" ", "")
-        sSplit = sTemp.Split(","c)
+        Dim sTemp As String = txtDesIV2_Key.Text.Replace(" ", "")
+        Dim sSplit() As String = sTemp.Split(","c)
         'And now the array of bytes
-        m_bytDES_IV = New Byte(7) {}
+        m_bytDES_IV = New Byte(vNumBlocks - 1) {}
         'Stores the IV for Encryption/Decryption
         Dim x As Integer
-        For x = 0 To 7
+        For x = 0 To vNumBlocks - 1
             m_bytDES_IV(x) = Byte.Parse(sSplit(x))
         Next
 
@@ -184,8 +170,8 @@ Partial Public Class frmMain
     End Function
 
     Private Function Get_IV() As Boolean
-        Dim mbReturn As Object = True
-        Dim vNumBlocks As Object = 16
+        Dim mbReturn As Boolean = True
+        Dim vNumBlocks As Integer = mc_AES_IV_len
         Dim sTest() As String
         'NOTE: Bool to unit test 0-255
         Dim i As Byte, bTest As Boolean
@@ -236,7 +222,7 @@ Partial Public Class frmMain
 
         If cmbEncryptAlg.Text.ToUpper.Contains("RIJ") Then
             'And now the array of bytes
-            m_bytAES_IV = New Byte((vNumBlocks - 1)) {}
+            m_bytAES_IV = New Byte(vNumBlocks - 1) {}
             'Stores the IV for Encryption/Decryption
             For x = 0 To m_bytAES_IV.Length - 1
                 m_bytAES_IV(x) = Byte.Parse(sSplit(x))
@@ -248,9 +234,9 @@ Partial Public Class frmMain
             sTemp = txtDesIV2_Key.Text.Replace(" ", "")
             sSplit = sTemp.Split(","c)
             'And now the array of bytes
-            m_bytDES_IV = New Byte(7) {}
+            m_bytDES_IV = New Byte(mc_DES_IV_len - 1) {}
             'Stores the IV for Encryption/Decryption
-            For x = 0 To 7
+            For x = 0 To mc_DES_IV_len - 1
                 m_bytDES_IV(x) = Byte.Parse(sSplit(x))
             Next
         End If
@@ -343,7 +329,7 @@ Partial Public Class frmMain
         Return Generator.Next(Min, Max)
     End Function
 
-    Public Function GeneratePassword(ByVal Min As Integer, ByVal Max As Integer)
+    Public Function GeneratePassword(ByVal Min As Integer, ByVal Max As Integer) As String
 
         Dim RANDOM_LIMIT As Integer
         Dim vCounter As Integer = 0
@@ -353,7 +339,6 @@ Partial Public Class frmMain
         Dim NUMBERS_ONLY As String = "12345678901234567890"
         Dim STRING_ONLY As String = "abcdefghijklmnopqrstuvwxyzyz"
         Dim STRING_ONLY_CAPS As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZYZ"
-        RANDOM_LIMIT = 8
         CHARS += STRING_ONLY
         CHARS += NUMBERS_ONLY
         CHARS += STRING_ONLY_CAPS
@@ -599,7 +584,7 @@ Partial Public Class frmMain
                 'Not even
             Else
                 Do Until sTemp.Length = 0
-                    sChunk = sTemp.Substring(0, 2).ToString()  'Extract two Characters
+                    sChunk = sTemp.Substring(0, 2)  'Extract two Characters
                     sChunk = Int32.Parse(sChunk, System.Globalization.NumberStyles.HexNumber).ToString
                     sHexNum &= Chr(CInt(sChunk))
                     sTemp = sTemp.Substring(2, sTemp.Length - 2) 'remove two characters from the input
@@ -626,7 +611,7 @@ Partial Public Class frmMain
                 'Not a multiple of three
             Else
                 Do Until sTemp.Length = 0
-                    sChunk = sTemp.Substring(0, 3).ToString()  'Extract three Characters
+                    sChunk = sTemp.Substring(0, 3)  'Extract three Characters
                     sChunk = Chr(CInt(sChunk)).ToString
                     sHexNum &= sChunk
 
@@ -651,7 +636,7 @@ Partial Public Class frmMain
             sTemp = eString
 
             Do Until sTemp.Length = 0
-                sChunk = sTemp.Substring(0, 1).ToString()
+                sChunk = sTemp.Substring(0, 1)
                 sChunk = Asc(sChunk).ToString("000")
                 sHexNum &= sChunk
 
@@ -675,8 +660,8 @@ Partial Public Class frmMain
             sTemp = eString
 
             Do Until sTemp.Length = 0
-                sChunk = sTemp.Substring(0, 1).ToString()
-                sChunk = Hex(Asc(sChunk.ToString())).PadLeft(2, "0"c)
+                sChunk = sTemp.Substring(0, 1)
+                sChunk = Hex(Asc(sChunk)).PadLeft(2, "0"c)
                 sHexNum &= sChunk
 
                 sTemp = sTemp.Substring(1, sTemp.Length - 1) 'remove one character from the input
