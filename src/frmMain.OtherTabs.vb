@@ -297,11 +297,9 @@ Partial Public Class frmMain
             Dim dbytes() As Byte
             ' Throws FormatException if the text is not valid base64.
             dbytes = Convert.FromBase64String(txtEncodedText.Text)
-            Dim Decoded As String
             ' Bytes that are ASCII are also valid UTF-8, so text encoded above decodes back the
             ' same way.
-            Decoded = System.Text.Encoding.UTF8.GetString(dbytes)
-            txtEncodePlainText.Text = Decoded
+            txtEncodePlainText.Text = System.Text.Encoding.UTF8.GetString(dbytes)
         Else
             txtEncodePlainText.Text = Change_Asc_Encryption_2_Raw(txtEncodedText.Text)
         End If
@@ -325,14 +323,8 @@ Partial Public Class frmMain
         Dim returnstring As String = ""
         Dim byteArray() As Byte = System.Text.Encoding.Unicode.GetBytes(thetext)
         Dim eachbyte As Byte
-        Dim iLoopCount As Integer
-        iLoopCount = 0
         For Each eachbyte In byteArray
-            If iLoopCount < byteArray.Length Then
-                Dim strTemp As String = Convert.ToString(eachbyte, 2).PadLeft(8, "0"c)
-                returnstring += strTemp
-            End If
-            iLoopCount += 1
+            returnstring += Convert.ToString(eachbyte, 2).PadLeft(8, "0"c)
         Next
         Return returnstring
     End Function
@@ -358,14 +350,14 @@ Partial Public Class frmMain
     ''' </summary>
     Private Function Bits_To_String(bitstring As String) As String
         'Created 02/13/2020
-        Dim bitLength As Object = bitstring.Length
+        Dim bitLength As Integer = bitstring.Length
         Dim charCount As Integer
         Dim arrSplitbits As New List(Of String)
         Dim newString As String
         Dim newByte As Byte
         newByte = 0
         Dim lstNewbytes As New List(Of Byte)
-        For charCount = 0 To CInt(bitLength - 1) Step 8
+        For charCount = 0 To bitLength - 1 Step 8
             newString = bitstring.Substring(charCount, 8)
             Dim newvalue As String
             newvalue = Convert.ToInt32(newString, 2)
@@ -399,7 +391,6 @@ Partial Public Class frmMain
         Dim iPhrase As Integer = 1
         Dim iTextbits As Integer = 1
         Dim strReturn As String = ""
-        Dim strXONOR As String
         For iPhrase = 0 To phraseStr.Length - 1
             arrphrasebits(iPhrase) = Mid(phraseStr, iPhrase + 1, 1)
         Next
@@ -411,7 +402,6 @@ Partial Public Class frmMain
         ' Reversing the scramble must cycle through the phrase the same way.
         iPhrase = 1
         iTextbits = 1
-        strXONOR = ""
         For iTextbits = 0 To arrTextbits.Length - 1
             If iPhrase >= arrphrasebits.Length Then iPhrase = 0
             ' The "0"/"1" strings are compared against the numbers 0 and 1 through late-bound
@@ -443,7 +433,7 @@ Partial Public Class frmMain
     Private Sub Get_CRL_Lists()
         ' The form's controls and message boxes are reached through Invoke, which runs them on the
         ' UI thread also when the threaded scan runs this method on its worker.
-        Dim strServer As Object = Invoke(New Func(Of String)(Function() txtPath2check.Text))
+        Dim strFolder As String = Invoke(New Func(Of String)(Function() txtPath2check.Text))
         Dim cert As New Chilkat.Cert()
         Dim Counter As Integer = 0
         Dim files() As String = Nothing
@@ -452,7 +442,7 @@ Partial Public Class frmMain
         CancelMarker = False
         Dim success As Boolean
         Try
-            files = Directory.GetFiles(CStr(strServer), "*.exe", SearchOption.TopDirectoryOnly)
+            files = Directory.GetFiles(strFolder, "*.exe", SearchOption.TopDirectoryOnly)
             ' The default button is No, so pressing Enter cancels the scan. Only .exe files
             ' directly in the folder are counted, not subfolders.
             If vbNo = Invoke(New Func(Of DialogResult)(Function() MessageBox.Show("This may take very long time to get all certs for " & files.Length.ToString & " items to check. Do you want to continue?", "Long time....",

@@ -3,8 +3,6 @@ Imports System.Security.Cryptography
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Private Sub CmdRunPassword_Click(sender As Object, e As EventArgs) Handles CmdRunPassword.Click
 
         Dim Glob As New Chilkat.Global()
@@ -64,8 +62,7 @@ Partial Public Class frmMain
         ' PBKDF1 gives at most one hash's length: 160 bits for SHA-1.
         Dim L As Integer = 160
         Dim Encoder As String = "hex"
-        Dim vDk As String = pbkdf.Pbkdf1(Passwords, Charset, Digest, Salt, IterationCount, L, Encoder)
-        TxtPBKDFSaltSha1.Text = vDk
+        TxtPBKDFSaltSha1.Text = pbkdf.Pbkdf1(Passwords, Charset, Digest, Salt, IterationCount, L, Encoder)
     End Sub
 
     Private Sub CmdRandomPwd_Click(sender As Object, e As EventArgs) Handles CmdRandomPwd.Click

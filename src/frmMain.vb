@@ -39,6 +39,7 @@ Partial Public Class frmMain
     Private Const mc_FULLRSAPUBLIC As String = "FullRSAPublic.key"
     Private Const mc_FULLRSAPRIVATE As String = "FullRSAPrivate.key"
 
+    'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
 End Class
