@@ -354,8 +354,6 @@ Partial Public Class frmMain
         Dim charCount As Integer
         Dim arrSplitbits As New List(Of String)
         Dim newString As String
-        Dim newByte As Byte
-        newByte = 0
         Dim lstNewbytes As New List(Of Byte)
         For charCount = 0 To bitLength - 1 Step 8
             newString = bitstring.Substring(charCount, 8)
@@ -375,8 +373,7 @@ Partial Public Class frmMain
         Next
         ' The bytes are read back as UTF-16LE, two bytes per character. XOR'd bytes often form
         ' code points that are not readable text.
-        Dim result As String = System.Text.Encoding.Unicode.GetString(thebytes)
-        Return result
+        Return System.Text.Encoding.Unicode.GetString(thebytes)
     End Function
 
     ''' <summary>
